@@ -1,10 +1,7 @@
-Imports System.IO
-Imports Xunit
-
 Public Class ModuleTests
     <Fact>
     Public Sub RfcFolderIsOnTheCurrentDrive()
-        Dim expected = Directory.GetCurrentDirectory().Substring(0, 2) & "\TrfRfc"
+        Dim expected = IO.Directory.GetCurrentDirectory().Substring(0, 2) & "\TrfRfc"
         Assert.Equal(expected, Module1.mPathRfc)
         Assert.Equal(expected, Module1.mstrPathRfc)
     End Sub
